@@ -64,6 +64,20 @@ Public Class Form2Tests
         Assert.True(main.Panel5.Visible)
     End Sub
 
+    <Fact>
+    Public Sub Pointer_HighlightsMenuEntriesAndTheRedX_AndShowsNoOverTheStatusStrip()
+        For Each entry In {main.Label7, main.Label10, main.Label11, main.Label12, main.Label13, main.Label14, main.Label15}
+            Raise(entry, "MouseEnter")
+            Assert.Equal(Color.Blue, entry.BackColor)
+            Raise(entry, "MouseLeave")
+            Assert.Equal(Color.White, entry.BackColor)
+        Next
+        Raise(main.Label37, "MouseEnter")
+        Assert.Equal(Color.Yellow, main.Label37.BackColor)
+        Raise(main.StatusStrip1, "MouseEnter")
+        Assert.Equal(Cursors.No, main.Cursor)
+    End Sub
+
     <Theory>
     <InlineData("Label7", "StatusStrip5", "Panel5", "ShapeContainer5", "Currently Displaying Clock 3.0 SE")>
     <InlineData("Label13", "StatusStrip4", "Panel4", "ShapeContainer4", "Currently Displaying Callsign Region Map")>
