@@ -40,28 +40,29 @@ Public Class Form2
 
     ''' <summary>
     ''' Label4 is the seconds count to the right of the colon. Its text converts to a number, so
-    ''' "00" + 1 gives 1. The rollover to 0 happens in the same tick, so 60 is never shown.
+    ''' "00" + 1 gives 1. The rollover to 0 happens in the same tick, so 60 is never shown, and it
+    ''' adds the minute.
     ''' </summary>
     Private Sub StopClockSec_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StopClockSec.Tick
         Label4.Text = Label4.Text + 1
         If Label4.Text = 60 Then
             Label4.Text = 0
+            StopClockMin_Tick(sender, e)
         End If
 
     End Sub
     ''' <summary>
-    ''' Minutes come from a separate 60 s timer, not from the seconds rollover, and have no upper
-    ''' limit.
+    ''' Minutes come from the seconds rollover, so stopping, starting and resetting keep them in
+    ''' step with the seconds. They have no upper limit.
     ''' </summary>
-    Private Sub StopClockMin_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StopClockMin.Tick
+    Private Sub StopClockMin_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Label5.Text = Label5.Text + 1
 
     End Sub
 
     ''' <summary>
     ''' Enabling a running timer does not restart it. After Button2 stops both timers, this starts a
-    ''' full new interval for each. The next minute then comes 60 s after this click, while the
-    ''' seconds continue from their shown value.
+    ''' full new interval for each, and the seconds continue from their shown value.
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         StopClockMin.Enabled = True
@@ -90,32 +91,32 @@ Public Class Form2
     End Sub
 
     ''' <summary>
-    ''' Label2's text is converted to a number on every tick. Empty or non-numeric text throws
-    ''' InvalidCastException here, not in Button4. A start value of 0 or less never hits 0, so the
-    ''' count keeps running into negative numbers.
+    ''' Label2's text is converted to a number on every tick; Button4 lets only numbers into it. A
+    ''' start value of 0 or less stops after one tick, below 0.
     ''' </summary>
     Private Sub TimerSec_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerSec.Tick
         Dim loopSec As Boolean = False
 
         Label2.Text = Label2.Text - 1
 
-        If Label2.Text = 0 Then
-            ' loopSec is always False here, so this always stops the countdown at zero.
+        If Label2.Text <= 0 Then
+            ' loopSec is always False here, so this always stops the countdown at zero or below.
             TimerSec.Enabled = loopSec And TimerFlash.Enabled
         End If
 
     End Sub
 
     ''' <summary>
-    ''' The text is copied unchecked. Its validity only matters once TimerSec ticks.
+    ''' Only a number is copied, because TimerSec converts Label2's text on every tick. Other text
+    ''' leaves Label2 as it was.
     ''' </summary>
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
-        Label2.Text = TextBox1.Text
+        If IsNumeric(TextBox1.Text) Then Label2.Text = TextBox1.Text
     End Sub
 
     ''' <summary>
     ''' Label2 is not reset here, so Start resumes from the shown value. If Button4 was never
-    ''' pressed, "00" becomes -1 on the first tick.
+    ''' pressed, "00" becomes -1 on the first tick, and the count stops there.
     ''' </summary>
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         TimerSec.Enabled = True

@@ -124,7 +124,7 @@ Public Class Form2Tests
     End Sub
 
     <Fact>
-    Public Sub StopClock_CountsUpRollsOverAt60_StopsAndResets()
+    Public Sub StopClock_CountsUpRollsOverAt60IntoTheMinute_StopsAndResets()
         Raise(main.Label11, "Click")
         main.Button1.PerformClick()
         Assert.True(main.StopClockSec.Enabled And main.StopClockMin.Enabled)
@@ -132,10 +132,10 @@ Public Class Form2Tests
             Raise(main.StopClockSec, "Tick")
         Next
         Assert.Equal("59", main.Label4.Text)
-        Raise(main.StopClockSec, "Tick")
-        Assert.Equal("0", main.Label4.Text)
         Raise(main.StopClockMin, "Tick")
-        Assert.Equal("1", main.Label5.Text)
+        Assert.Equal("00", main.Label5.Text)
+        Raise(main.StopClockSec, "Tick")
+        Assert.Equal({"1", "0"}, {main.Label5.Text, main.Label4.Text})
 
         main.Button2.PerformClick()
         Assert.False(main.StopClockSec.Enabled Or main.StopClockMin.Enabled)
@@ -144,7 +144,7 @@ Public Class Form2Tests
     End Sub
 
     <Fact>
-    Public Sub Timer_CountsDownFromTheSetNumberAndStopsAtZero()
+    Public Sub Timer_CountsDownFromTheSetNumberAndStopsAtZero_AndSetsOnlyANumber()
         Raise(main.Label10, "Click")
         main.TextBox1.Text = "2"
         main.Button4.PerformClick()
@@ -156,6 +156,10 @@ Public Class Form2Tests
         Raise(main.TimerSec, "Tick")
         Assert.Equal("0", main.Label2.Text)
         Assert.False(main.TimerSec.Enabled)
+
+        main.TextBox1.Text = "abc"
+        main.Button4.PerformClick()
+        Assert.Equal("0", main.Label2.Text)
     End Sub
 
     <Fact>
