@@ -253,15 +253,14 @@ Public Class Form2
     ''' is a fixed whole number of hours, so the result does not depend on the date.
     ''' </summary>
     Private Sub Clock_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Clock.Tick
-        Dim MyTimeZone As String
-        Dim SelectedTimeZone As String
+        Dim DisplayTimeZone As String
+        Dim LocationTimeZone As String
 
-        ' MyTimeZone comes from ComboBox1, the display list that sits beside "Currently Displaying
-        ' Time Zone" and has a "Choose Time Zone" entry. SelectedTimeZone comes from ComboBox2,
-        ' the "My Location" list. If either list has nothing selected, or shows "Choose Time
-        ' Zone", no branch matches and the hour from the previous tick stays.
-        MyTimeZone = (ComboBox1.SelectedItem)
-        SelectedTimeZone = (ComboBox2.SelectedItem)
+        ' ComboBox1 sits beside "Currently Displaying Time Zone" and ComboBox2 beside "My
+        ' Location". If either list has nothing selected, or shows "Choose Time Zone", no branch
+        ' matches and the hour from the previous tick stays.
+        DisplayTimeZone = ComboBox1.SelectedItem
+        LocationTimeZone = ComboBox2.SelectedItem
 
         ' Minutes and seconds are copied without conversion, because every offset below is whole
         ' hours.
@@ -270,179 +269,178 @@ Public Class Form2
 
         ' In each branch the first zone is the location (ComboBox2) and the second is the display
         ' zone (ComboBox1). For example, location Atlantic and display Eastern turns 14 into 13.
-        If SelectedTimeZone = "Atlantic" And MyTimeZone = "Atlantic" Then
+        If LocationTimeZone = "Atlantic" And DisplayTimeZone = "Atlantic" Then
 
             Label25.Text = My.Computer.Clock.LocalTime.Hour
             Label28.Text = My.Computer.Clock.LocalTime.Minute
             Label29.Text = My.Computer.Clock.LocalTime.Second
         End If
 
-        If SelectedTimeZone = "Atlantic" And MyTimeZone = "Eastern" Then
+        If LocationTimeZone = "Atlantic" And DisplayTimeZone = "Eastern" Then
 
             Label25.Text = My.Computer.Clock.LocalTime.Hour - 1
 
         End If
 
-        If SelectedTimeZone = "Atlantic" And MyTimeZone = "Central" Then
+        If LocationTimeZone = "Atlantic" And DisplayTimeZone = "Central" Then
 
             Label25.Text = My.Computer.Clock.LocalTime.Hour - 2
 
         End If
 
-        If SelectedTimeZone = "Atlantic" And MyTimeZone = "Mountain" Then
+        If LocationTimeZone = "Atlantic" And DisplayTimeZone = "Mountain" Then
 
             Label25.Text = My.Computer.Clock.LocalTime.Hour - 3
 
         End If
 
-        If SelectedTimeZone = "Atlantic" And MyTimeZone = "Pacific" Then
+        If LocationTimeZone = "Atlantic" And DisplayTimeZone = "Pacific" Then
 
             Label25.Text = My.Computer.Clock.LocalTime.Hour - 4
 
         End If
 
-        If SelectedTimeZone = "Atlantic" And MyTimeZone = "Alaska" Then
+        If LocationTimeZone = "Atlantic" And DisplayTimeZone = "Alaska" Then
 
             Label25.Text = My.Computer.Clock.LocalTime.Hour - 5
 
         End If
 
-        If SelectedTimeZone = "Atlantic" And MyTimeZone = "Hawaii" Then
+        If LocationTimeZone = "Atlantic" And DisplayTimeZone = "Hawaii" Then
 
             Label25.Text = My.Computer.Clock.LocalTime.Hour - 7
 
         End If
 
-        If SelectedTimeZone = "Eastern" And MyTimeZone = "Atlantic" Then
+        If LocationTimeZone = "Eastern" And DisplayTimeZone = "Atlantic" Then
 
             Label25.Text = My.Computer.Clock.LocalTime.Hour + 1
 
         End If
 
-        If SelectedTimeZone = "Eastern" And MyTimeZone = "Eastern" Then
+        If LocationTimeZone = "Eastern" And DisplayTimeZone = "Eastern" Then
 
             Label25.Text = My.Computer.Clock.LocalTime.Hour
 
         End If
 
-        If SelectedTimeZone = "Eastern" And MyTimeZone = "Central" Then
+        If LocationTimeZone = "Eastern" And DisplayTimeZone = "Central" Then
 
             Label25.Text = My.Computer.Clock.LocalTime.Hour - 1
 
         End If
 
-        If SelectedTimeZone = "Eastern" And MyTimeZone = "Mountain" Then
+        If LocationTimeZone = "Eastern" And DisplayTimeZone = "Mountain" Then
 
             Label25.Text = My.Computer.Clock.LocalTime.Hour - 2
 
         End If
 
-        If SelectedTimeZone = "Eastern" And MyTimeZone = "Pacific" Then
+        If LocationTimeZone = "Eastern" And DisplayTimeZone = "Pacific" Then
 
             Label25.Text = My.Computer.Clock.LocalTime.Hour - 3
 
         End If
 
-        If SelectedTimeZone = "Eastern" And MyTimeZone = "Alaska" Then
+        If LocationTimeZone = "Eastern" And DisplayTimeZone = "Alaska" Then
 
             Label25.Text = My.Computer.Clock.LocalTime.Hour - 4
 
         End If
 
-        If SelectedTimeZone = "Eastern" And MyTimeZone = "Hawaii" Then
+        If LocationTimeZone = "Eastern" And DisplayTimeZone = "Hawaii" Then
 
             Label25.Text = My.Computer.Clock.LocalTime.Hour - 6
 
         End If
 
-        ' NewCentral is just the local hour read once. Every later branch uses it whatever the
-        ' zone names are.
-        Dim NewCentral As Integer
-        NewCentral = My.Computer.Clock.LocalTime.Hour
+        ' Every later branch uses the local hour read once here.
+        Dim LocalHour As Integer
+        LocalHour = My.Computer.Clock.LocalTime.Hour
 
-        If SelectedTimeZone = "Central" And MyTimeZone = "Atlantic" Then
+        If LocationTimeZone = "Central" And DisplayTimeZone = "Atlantic" Then
 
-            Label25.Text = NewCentral + 2
-
-        End If
-
-        If SelectedTimeZone = "Central" And MyTimeZone = "Eastern" Then
-
-            Label25.Text = NewCentral + 1
-
+            Label25.Text = LocalHour + 2
 
         End If
 
-        If SelectedTimeZone = "Central" And MyTimeZone = "Central" Then
+        If LocationTimeZone = "Central" And DisplayTimeZone = "Eastern" Then
 
-            Label25.Text = NewCentral
+            Label25.Text = LocalHour + 1
+
 
         End If
 
-        If SelectedTimeZone = "Central" And MyTimeZone = "Mountain" Then
+        If LocationTimeZone = "Central" And DisplayTimeZone = "Central" Then
 
-            Label25.Text = NewCentral - 1
-
-        End If
-
-        If SelectedTimeZone = "Central" And MyTimeZone = "Pacific" Then
-
-            Label25.Text = NewCentral - 2
-        End If
-
-        If SelectedTimeZone = "Central" And MyTimeZone = "Alaska" Then
-
-            Label25.Text = NewCentral - 3
-        End If
-
-        If SelectedTimeZone = "Central" And MyTimeZone = "Hawaii" Then
-
-            Label25.Text = NewCentral - 5
-        End If
-
-        If SelectedTimeZone = "Mountain" And MyTimeZone = "Atlantic" Then
-
-            Label25.Text = NewCentral + 3
+            Label25.Text = LocalHour
 
         End If
 
+        If LocationTimeZone = "Central" And DisplayTimeZone = "Mountain" Then
 
-        If SelectedTimeZone = "Mountain" And MyTimeZone = "Eastern" Then
+            Label25.Text = LocalHour - 1
 
-            Label25.Text = NewCentral + 2
+        End If
+
+        If LocationTimeZone = "Central" And DisplayTimeZone = "Pacific" Then
+
+            Label25.Text = LocalHour - 2
+        End If
+
+        If LocationTimeZone = "Central" And DisplayTimeZone = "Alaska" Then
+
+            Label25.Text = LocalHour - 3
+        End If
+
+        If LocationTimeZone = "Central" And DisplayTimeZone = "Hawaii" Then
+
+            Label25.Text = LocalHour - 5
+        End If
+
+        If LocationTimeZone = "Mountain" And DisplayTimeZone = "Atlantic" Then
+
+            Label25.Text = LocalHour + 3
 
         End If
 
 
-        If SelectedTimeZone = "Mountain" And MyTimeZone = "Central" Then
+        If LocationTimeZone = "Mountain" And DisplayTimeZone = "Eastern" Then
 
-            Label25.Text = NewCentral + 1
-
-        End If
-
-        If SelectedTimeZone = "Mountain" And MyTimeZone = "Mountain" Then
-
-            Label25.Text = NewCentral
-
-        End If
-
-        If SelectedTimeZone = "Mountain" And MyTimeZone = "Pacific" Then
-
-            Label25.Text = NewCentral - 1
+            Label25.Text = LocalHour + 2
 
         End If
 
 
-        If SelectedTimeZone = "Mountain" And MyTimeZone = "Alaska" Then
+        If LocationTimeZone = "Mountain" And DisplayTimeZone = "Central" Then
 
-            Label25.Text = NewCentral - 2
+            Label25.Text = LocalHour + 1
+
+        End If
+
+        If LocationTimeZone = "Mountain" And DisplayTimeZone = "Mountain" Then
+
+            Label25.Text = LocalHour
+
+        End If
+
+        If LocationTimeZone = "Mountain" And DisplayTimeZone = "Pacific" Then
+
+            Label25.Text = LocalHour - 1
 
         End If
 
 
-        If SelectedTimeZone = "Mountain" And MyTimeZone = "Hawaii" Then
+        If LocationTimeZone = "Mountain" And DisplayTimeZone = "Alaska" Then
 
-            Label25.Text = NewCentral - 4
+            Label25.Text = LocalHour - 2
+
+        End If
+
+
+        If LocationTimeZone = "Mountain" And DisplayTimeZone = "Hawaii" Then
+
+            Label25.Text = LocalHour - 4
 
 
         End If
@@ -453,135 +451,135 @@ Public Class Form2
         ' previous tick's hour, or 0 from the designer's "00".
         Dim TimeNow As Integer = Label25.Text
 
-        If SelectedTimeZone = "Pacific" And MyTimeZone = "Atlantic" Then
+        If LocationTimeZone = "Pacific" And DisplayTimeZone = "Atlantic" Then
 
-            TimeNow = NewCentral + 4
-
-        End If
-
-        If SelectedTimeZone = "Pacific" And MyTimeZone = "Eastern" Then
-
-            TimeNow = NewCentral + 3
+            TimeNow = LocalHour + 4
 
         End If
 
-        If SelectedTimeZone = "Pacific" And MyTimeZone = "Central" Then
+        If LocationTimeZone = "Pacific" And DisplayTimeZone = "Eastern" Then
 
-            TimeNow = NewCentral + 2
-
-        End If
-
-        If SelectedTimeZone = "Pacific" And MyTimeZone = "Mountain" Then
-
-            TimeNow = NewCentral + 1
+            TimeNow = LocalHour + 3
 
         End If
 
-        If SelectedTimeZone = "Pacific" And MyTimeZone = "Pacific" Then
+        If LocationTimeZone = "Pacific" And DisplayTimeZone = "Central" Then
 
-            TimeNow = NewCentral
+            TimeNow = LocalHour + 2
 
         End If
 
+        If LocationTimeZone = "Pacific" And DisplayTimeZone = "Mountain" Then
 
-        If SelectedTimeZone = "Pacific" And MyTimeZone = "Alaska" Then
+            TimeNow = LocalHour + 1
 
-            TimeNow = NewCentral - 1
+        End If
+
+        If LocationTimeZone = "Pacific" And DisplayTimeZone = "Pacific" Then
+
+            TimeNow = LocalHour
 
         End If
 
 
-        If SelectedTimeZone = "Pacific" And MyTimeZone = "Hawaii" Then
+        If LocationTimeZone = "Pacific" And DisplayTimeZone = "Alaska" Then
 
-            TimeNow = NewCentral - 3
-
-        End If
-
-
-        If SelectedTimeZone = "Alaska" And MyTimeZone = "Atlantic" Then
-
-            TimeNow = NewCentral + 5
-
-        End If
-
-        If SelectedTimeZone = "Alaska" And MyTimeZone = "Eastern" Then
-
-            TimeNow = NewCentral + 4
-
-        End If
-
-        If SelectedTimeZone = "Alaska" And MyTimeZone = "Central" Then
-
-            TimeNow = NewCentral + 3
-
-        End If
-
-        If SelectedTimeZone = "Alaska" And MyTimeZone = "Mountain" Then
-
-            TimeNow = NewCentral + 2
-
-        End If
-
-        If SelectedTimeZone = "Alaska" And MyTimeZone = "Pacific" Then
-
-            TimeNow = NewCentral + 1
-
-        End If
-
-        If SelectedTimeZone = "Alaska" And MyTimeZone = "Alaska" Then
-
-            TimeNow = NewCentral
+            TimeNow = LocalHour - 1
 
         End If
 
 
-        If SelectedTimeZone = "Alaska" And MyTimeZone = "Hawaii" Then
+        If LocationTimeZone = "Pacific" And DisplayTimeZone = "Hawaii" Then
 
-            TimeNow = NewCentral - 2
-
-        End If
-
-        If SelectedTimeZone = "Hawaii" And MyTimeZone = "Atlantic" Then
-
-            TimeNow = NewCentral + 7
+            TimeNow = LocalHour - 3
 
         End If
 
 
-        If SelectedTimeZone = "Hawaii" And MyTimeZone = "Eastern" Then
+        If LocationTimeZone = "Alaska" And DisplayTimeZone = "Atlantic" Then
 
-            TimeNow = NewCentral + 6
-
-        End If
-
-        If SelectedTimeZone = "Hawaii" And MyTimeZone = "Central" Then
-
-            TimeNow = NewCentral + 5
+            TimeNow = LocalHour + 5
 
         End If
 
-        If SelectedTimeZone = "Hawaii" And MyTimeZone = "Mountain" Then
+        If LocationTimeZone = "Alaska" And DisplayTimeZone = "Eastern" Then
 
-            TimeNow = NewCentral + 4
-
-        End If
-
-        If SelectedTimeZone = "Hawaii" And MyTimeZone = "Pacific" Then
-
-            TimeNow = NewCentral + 3
+            TimeNow = LocalHour + 4
 
         End If
 
-        If SelectedTimeZone = "Hawaii" And MyTimeZone = "Alaska" Then
+        If LocationTimeZone = "Alaska" And DisplayTimeZone = "Central" Then
 
-            TimeNow = NewCentral + 2
+            TimeNow = LocalHour + 3
+
+        End If
+
+        If LocationTimeZone = "Alaska" And DisplayTimeZone = "Mountain" Then
+
+            TimeNow = LocalHour + 2
+
+        End If
+
+        If LocationTimeZone = "Alaska" And DisplayTimeZone = "Pacific" Then
+
+            TimeNow = LocalHour + 1
+
+        End If
+
+        If LocationTimeZone = "Alaska" And DisplayTimeZone = "Alaska" Then
+
+            TimeNow = LocalHour
 
         End If
 
 
-        If SelectedTimeZone = "Hawaii" And MyTimeZone = "Hawaii" Then
+        If LocationTimeZone = "Alaska" And DisplayTimeZone = "Hawaii" Then
 
-            TimeNow = NewCentral
+            TimeNow = LocalHour - 2
+
+        End If
+
+        If LocationTimeZone = "Hawaii" And DisplayTimeZone = "Atlantic" Then
+
+            TimeNow = LocalHour + 7
+
+        End If
+
+
+        If LocationTimeZone = "Hawaii" And DisplayTimeZone = "Eastern" Then
+
+            TimeNow = LocalHour + 6
+
+        End If
+
+        If LocationTimeZone = "Hawaii" And DisplayTimeZone = "Central" Then
+
+            TimeNow = LocalHour + 5
+
+        End If
+
+        If LocationTimeZone = "Hawaii" And DisplayTimeZone = "Mountain" Then
+
+            TimeNow = LocalHour + 4
+
+        End If
+
+        If LocationTimeZone = "Hawaii" And DisplayTimeZone = "Pacific" Then
+
+            TimeNow = LocalHour + 3
+
+        End If
+
+        If LocationTimeZone = "Hawaii" And DisplayTimeZone = "Alaska" Then
+
+            TimeNow = LocalHour + 2
+
+        End If
+
+
+        If LocationTimeZone = "Hawaii" And DisplayTimeZone = "Hawaii" Then
+
+            TimeNow = LocalHour
 
         End If
 
