@@ -95,13 +95,10 @@ Public Class Form2
     ''' start value of 0 or less stops after one tick, below 0.
     ''' </summary>
     Private Sub TimerSec_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerSec.Tick
-        Dim loopSec As Boolean = False
-
         Label2.Text = Label2.Text - 1
 
         If Label2.Text <= 0 Then
-            ' loopSec is always False here, so this always stops the countdown at zero or below.
-            TimerSec.Enabled = loopSec And TimerFlash.Enabled
+            TimerSec.Enabled = False
         End If
 
     End Sub
